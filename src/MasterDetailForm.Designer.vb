@@ -137,13 +137,13 @@ Partial Class MasterDetailForm
         '
         'MasterBindingSource
         '
-        Me.MasterBindingSource.DataMember = "Master"
         Me.MasterBindingSource.DataSource = Me.DataSet1
+        Me.MasterBindingSource.DataMember = "Master"
         '
         'DetailBindingSource
         '
-        Me.DetailBindingSource.DataMember = "Detail"
         Me.DetailBindingSource.DataSource = Me.DataSet1
+        Me.DetailBindingSource.DataMember = "Detail"
         '
         'BindingNavigator1
         '
