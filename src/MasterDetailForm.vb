@@ -43,17 +43,17 @@ Public Class MasterDetailForm
     End Sub
 
     Private Sub MasterBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MasterBindingSource.CurrentItemChanged
-        Dim ChildRowView As DataRowView
+        Dim MasterRowView As DataRowView
 
         ' Commits pending edits to the header row.
         Me.MasterBindingSource.EndEdit()
 
 
-        ChildRowView = Me.MasterBindingSource.Current
+        MasterRowView = Me.MasterBindingSource.Current
         ' Current is Nothing on an empty header list; the filter then stays unchanged.
-        If ChildRowView IsNot Nothing Then
+        If MasterRowView IsNot Nothing Then
             ' Header ID 4 gives the filter "IdTestata = 4", showing its ten lines.
-            Me.DetailBindingSource.Filter = "IdTestata = " & CType(ChildRowView.Item(("id")), Integer).ToString()
+            Me.DetailBindingSource.Filter = "IdTestata = " & MasterRowView.Item("ID").ToString()
         End If
     End Sub
 
