@@ -26,16 +26,15 @@ Public Class MasterDetailForm
         Next
         Me.DataSet1.Tables("Master").AcceptChanges()
 
-        ' Name lookups ignore case when only one name matches, so "master" and "id" resolve.
-        For Each MasterRow In Me.DataSet1.Tables("master").Rows
+        For Each MasterRow In Me.DataSet1.Tables("Master").Rows
             ' Detail
             For iDetail = 1 To 10
                 DetailRow = Me.DataSet1.Tables("Detail").NewRow
                 ' Must be an existing Master ID; the Detail foreign key rejects other values on
                 ' Add.
-                DetailRow.Item("idTestata") = MasterRow("id")
+                DetailRow.Item("IdTestata") = MasterRow("ID")
                 DetailRow.Item("Riga") = iDetail
-                DetailRow.Item("Descrizione") = "Detail " & MasterRow.Item("Id").ToString & "-" & iDetail.ToString
+                DetailRow.Item("Descrizione") = "Detail " & MasterRow.Item("ID").ToString & "-" & iDetail.ToString
                 Me.DataSet1.Tables("Detail").Rows.Add(DetailRow)
             Next
         Next
